@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
 Imports Xunit
 Imports torteTro
 
@@ -21,13 +19,7 @@ Public Class TorteTroTests
             .failedList = New List(Of albevan_TransLog) From {New albevan_TransLog With {.address = "a@b.c", .reason = "550", .tryNumber = 2}}}
         Assert.Equal(43, stat.treatedMessages_Number)
 
-        Dim formatter As New BinaryFormatter()
-        Dim copy As albevanStat_File
-        Using stream As New MemoryStream()
-            formatter.Serialize(stream, stat)
-            stream.Position = 0
-            copy = CType(formatter.Deserialize(stream), albevanStat_File)
-        End Using
+        Dim copy = RoundTrip(stat)
         Assert.Equal(43, copy.treatedMessages_Number)
         Assert.Equal("news", copy.subject)
         Assert.Equal(albevanStat_File.TRANSMISSION_STAT_CONST.PROCESSING, copy.transmissionStat)

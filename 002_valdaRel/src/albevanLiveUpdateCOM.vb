@@ -150,6 +150,24 @@ Public Class albevanLiveUpdateCOM
 
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Component Designer.
+        InitializeComponent()
+    End Sub
+
+    'NOTE: The following procedure is required by the Component Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 5000
+    End Sub
+
 #Region "Fields"
     Private Const mClassName As String = "LUP COM"
     ''' <summary>
