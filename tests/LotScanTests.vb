@@ -25,4 +25,38 @@ Public Class LotScanTests
         Assert.Equal(System.IO.Path.GetTempPath(), ltfScan.defaut_ScannedDocs_Folder)
     End Sub
 
+    <Fact>
+    Public Sub IsHideRightPanelHidesAndShowsTheRightPanelAndItsSplitter()
+        Using form As New Form(), scanControl As New ltfScanControl()
+            form.Controls.Add(scanControl)
+            form.Show()
+            scanControl.isHideRightPanel = False
+            Assert.False(scanControl.panelRight.Visible)
+            Assert.False(scanControl.SplitterRight.Visible)
+            Assert.False(scanControl.isHideRightPanel)
+            scanControl.isHideRightPanel = True
+            Assert.True(scanControl.panelRight.Visible)
+            Assert.True(scanControl.SplitterRight.Visible)
+            Assert.True(scanControl.isHideRightPanel)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ScanScreensHoldEveryDeclaredControl()
+        Using dialog As New frmScanDialog()
+            AssertEveryDeclaredControlPlaced(dialog)
+            AssertEveryDeclaredControlPlaced(dialog.LtfScanControl1)
+            Dim scanControl = dialog.LtfScanControl1
+            Assert.Equal(New ToolStripItem() {scanControl.tsScan, scanControl.tsSave}, scanControl.ToolStrip1.Items.Cast(Of ToolStripItem)())
+            Assert.Same(scanControl.ImageListPage, scanControl.lsvScannedPage.LargeImageList)
+            Assert.Equal(DialogResult.OK, dialog.btnApply.DialogResult)
+            Assert.Equal(DialogResult.Cancel, dialog.btnCancel.DialogResult)
+        End Using
+        For Each screen As Form In {New frmScan(), New frmSavePicture(), New frmBatchScan(), New frmSc()}
+            Using screen
+                AssertEveryDeclaredControlPlaced(screen)
+            End Using
+        Next
+    End Sub
+
 End Class
