@@ -24,13 +24,12 @@ Namespace BibCommons
         End Class
 
         Public labels As New albevanLabels
-        Private language As CURRENT_LANGUAGE
 
         Sub New()
         End Sub
 
+        ''' <summary>The parts only pass their language; nothing reads it back.</summary>
         Sub New(ByVal language As CURRENT_LANGUAGE)
-            Me.language = language
         End Sub
     End Class
 
