@@ -255,11 +255,10 @@ Public Class albevanLiveUpdateCOM
         End Get
         Set(ByVal value As Boolean)
             p_isAutoStart = value
-            ' Each assignment of True enables the timer and divides its current interval by 50
-            ' again, so 5000 ms becomes 100 ms, then 2 ms. The quotient is rounded to an Integer.
-            ' An interval of 25 or less rounds to 0, and the Timer throws on it. Assigning False
-            ' leaves the timer and its interval unchanged.
-            If p_isAutoStart Then
+            ' Assigning True to a stopped timer enables it and divides its interval by 50, so
+            ' 5000 ms becomes 100 ms; assigning True again leaves it running at that interval.
+            ' Assigning False leaves the timer and its interval unchanged.
+            If p_isAutoStart And Not Timer1.Enabled Then
                 Timer1.Enabled = True
                 Timer1.Interval = Timer1.Interval / 50
             End If
