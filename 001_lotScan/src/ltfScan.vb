@@ -122,7 +122,7 @@ Public Class ltfScan
     ''' copies any change back into the caller's String.
     ''' </summary>
     <DllImport("user32", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
-    Public Shared Function GetActiveWindow() As Int64
+    Public Shared Function GetActiveWindow() As IntPtr
     End Function
 
     'int  PASCAL TWAIN_AcquireNative(HWND hWndApp, UINT wPixTypes)
@@ -181,45 +181,45 @@ Public Class ltfScan
     End Function
 
     ''' <summary>
-    ''' Overloads the DllImport version of the same name above: Integer arguments select that one,
-    ''' Long arguments select this one.
+    ''' Overloads the DllImport version of the same name above: an Integer window handle selects
+    ''' that one, an IntPtr handle selects this one.
     ''' </summary>
-    Public Declare Function TWAIN_AcquireToClipboard Lib "EZTW32.DLL" (ByVal hwndApp As Int64, ByVal wPixTypes As Int64) As Integer
+    Public Declare Function TWAIN_AcquireToClipboard Lib "EZTW32.DLL" (ByVal hwndApp As IntPtr, ByVal wPixTypes As Integer) As Integer
 
     ''' <summary>
     ''' Declare members are Shared even without the keyword, so they are called the same way as the
     ''' DllImport ones.
     ''' </summary>
-    Public Declare Function TWAIN_SetHideUI Lib "Eztw32.dll" (ByVal ui As Int64) As Int64
+    Public Declare Function TWAIN_SetHideUI Lib "Eztw32.dll" (ByVal ui As Integer) As Integer
 
     ' int  PASCAL TWAIN_OpenDefaultSource(HWND hwndApp);
     <DllImport("Eztw32.DLL", EntryPoint:="TWAIN_OpenDefaultSource", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
-    Public Shared Function TWAIN_OpenDefaultSource(ByVal hwnd As Int64) As Integer
+    Public Shared Function TWAIN_OpenDefaultSource(ByVal hwnd As IntPtr) As Integer
     End Function
 
     '  int  PASCAL TWAIN_SetCurrentResolution(double DPI);
-    Public Declare Function TWAIN_SetCurrentResolution Lib "Eztw32.dll" (ByVal neufdix As Double) As Int64
+    Public Declare Function TWAIN_SetCurrentResolution Lib "Eztw32.dll" (ByVal neufdix As Double) As Integer
 
     ' int  PASCAL TWAIN_SetCurrentPixelType(UINT wPixelType);
-    Public Declare Function TWAIN_SetCurrentPixelType Lib "Eztw32.dll" (ByVal deux As Int64) As Int64
+    Public Declare Function TWAIN_SetCurrentPixelType Lib "Eztw32.dll" (ByVal deux As Integer) As Integer
 
     ' int  PASCAL TWAIN_LoadSourceManager(void);
-    Public Declare Function TWAIN_LoadSourceManager Lib "Eztw32.dll" () As Int64
+    Public Declare Function TWAIN_LoadSourceManager Lib "Eztw32.dll" () As Integer
 
     '  int  PASCAL TWAIN_SetCurrentUnits(UINT  wPdfUnits);
-    Public Declare Function TWAIN_SetCurrentUnits Lib "Eztw32.dll" (ByVal zero As Int64) As Int64
+    Public Declare Function TWAIN_SetCurrentUnits Lib "Eztw32.dll" (ByVal zero As Integer) As Integer
 
     '  int  PASCAL TWAIN_SetBitDepth(UINT bitsperpixel);
-    Public Declare Function TWAIN_SetBitDepth Lib "Eztw32.dll" (ByVal zero As Int64) As Int64
+    Public Declare Function TWAIN_SetBitDepth Lib "Eztw32.dll" (ByVal zero As Integer) As Integer
 
     '  int  PASCAL TWAIN_OpenSourceManager(HWND hwnd);
-    Public Declare Function TWAIN_OpenSourceManager Lib "EZTW32.DLL" (ByVal hwnd As Int64) As Int64
+    Public Declare Function TWAIN_OpenSourceManager Lib "EZTW32.DLL" (ByVal hwnd As IntPtr) As Integer
 
     '  int  PASCAL TWAIN_CloseSource(void);
-    Public Declare Function TWAIN_CloseSource Lib "EZTW32.DLL" () As Int64
+    Public Declare Function TWAIN_CloseSource Lib "EZTW32.DLL" () As Integer
 
     ' int  PASCAL TWAIN_SelectImageSource(HWND hwnd);
-    Public Declare Function TWAIN_SelectImageSource Lib "EZTW32.DLL" (ByVal hwnd As Int64) As Integer
+    Public Declare Function TWAIN_SelectImageSource Lib "EZTW32.DLL" (ByVal hwnd As IntPtr) As Integer
 
     ' int  PASCAL TWAIN_State(void);
     Public Declare Function TWAIN_State Lib "EZTW32.DLL" () As Integer
@@ -227,46 +227,46 @@ Public Class ltfScan
 End Class
 
 ''' <summary>
-''' Repeats the declarations with Int64 parameters. As a separate class, its names do not clash with
-''' the ltfScan overloads.
+''' Repeats the declarations with IntPtr window handles. As a separate class, its names do not
+''' clash with the ltfScan overloads.
 ''' </summary>
 Public Class ltfScan2
     '    int  PASCAL TWAIN_AcquireToClipboard(HWND hwndApp, UINT wPixTypes);
     <DllImport("EZTW32.DLL", EntryPoint:="TWAIN_AcquireToClipboard", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
-    Public Shared Function TWAIN_AcquireToClipboard(ByVal hwndApp As Int64, ByVal wPixTypes As Int64) As Integer
+    Public Shared Function TWAIN_AcquireToClipboard(ByVal hwndApp As IntPtr, ByVal wPixTypes As Integer) As Integer
     End Function
 
     '    int PASCAL TWAIN_SetHideUI(int flag);
-    Public Declare Function TWAIN_SetHideUI Lib "Eztw32.dll" (ByVal ui As Int64) As Int64
+    Public Declare Function TWAIN_SetHideUI Lib "Eztw32.dll" (ByVal ui As Integer) As Integer
 
     '    int PASCAL TWAIN_OpenDefaultSource(HWND hwndApp);
     <DllImport("Eztw32.DLL", EntryPoint:="TWAIN_OpenDefaultSource", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
-    Public Shared Function TWAIN_OpenDefaultSource(ByVal hwnd As Int64) As Integer
+    Public Shared Function TWAIN_OpenDefaultSource(ByVal hwnd As IntPtr) As Integer
     End Function
 
     '    int PASCAL TWAIN_SetCurrentResolution(double DPI);
-    Public Declare Function TWAIN_SetCurrentResolution Lib "Eztw32.dll" (ByVal neufdix As Double) As Int64
+    Public Declare Function TWAIN_SetCurrentResolution Lib "Eztw32.dll" (ByVal neufdix As Double) As Integer
 
     '    int PASCAL TWAIN_SetCurrentPixelType(UINT wPixelType);
-    Public Declare Function TWAIN_SetCurrentPixelType Lib "Eztw32.dll" (ByVal deux As Int64) As Int64
+    Public Declare Function TWAIN_SetCurrentPixelType Lib "Eztw32.dll" (ByVal deux As Integer) As Integer
 
     '    int PASCAL TWAIN_LoadSourceManager(void);
-    Public Declare Function TWAIN_LoadSourceManager Lib "Eztw32.dll" () As Int64
+    Public Declare Function TWAIN_LoadSourceManager Lib "Eztw32.dll" () As Integer
 
     '    int PASCAL TWAIN_SetCurrentUnits(UINT  wPdfUnits);
-    Public Declare Function TWAIN_SetCurrentUnits Lib "Eztw32.dll" (ByVal zero As Int64) As Int64
+    Public Declare Function TWAIN_SetCurrentUnits Lib "Eztw32.dll" (ByVal zero As Integer) As Integer
 
     '    int PASCAL TWAIN_SetBitDepth(UINT bitsperpixel);
-    Public Declare Function TWAIN_SetBitDepth Lib "Eztw32.dll" (ByVal zero As Int64) As Int64
+    Public Declare Function TWAIN_SetBitDepth Lib "Eztw32.dll" (ByVal zero As Integer) As Integer
 
     '    int PASCAL TWAIN_OpenSourceManager(HWND hwnd);
-    Public Declare Function TWAIN_OpenSourceManager Lib "EZTW32.DLL" (ByVal hwnd As Int64) As Int64
+    Public Declare Function TWAIN_OpenSourceManager Lib "EZTW32.DLL" (ByVal hwnd As IntPtr) As Integer
 
     '    int PASCAL TWAIN_CloseSource(void);
-    Public Declare Function TWAIN_CloseSource Lib "EZTW32.DLL" () As Int64
+    Public Declare Function TWAIN_CloseSource Lib "EZTW32.DLL" () As Integer
 
     '    int PASCAL TWAIN_SelectImageSource(HWND hwnd);
-    Public Declare Function TWAIN_SelectImageSource Lib "EZTW32.DLL" (ByVal hwnd As Int64) As Integer
+    Public Declare Function TWAIN_SelectImageSource Lib "EZTW32.DLL" (ByVal hwnd As IntPtr) As Integer
 
     '    int PASCAL TWAIN_State(void);
     Public Declare Function TWAIN_State Lib "EZTW32.DLL" () As Integer
