@@ -3,6 +3,9 @@ Imports System.Reflection
 Imports System.Runtime.Serialization.Formatters.Binary
 Imports Xunit
 
+' Mono's Windows Forms is not safe to use from several threads at once: the test classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Module Helpers
 
     ''' <summary>Writes the value with the binary formatter and reads it back.</summary>
