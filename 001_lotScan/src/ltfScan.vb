@@ -15,7 +15,7 @@ Public Class ltfScan
     End Sub
 
     Private Const TOOL_NAME As String = "LTFSCAN"
-    Private m_is_debug As Boolean
+    Private m_isHideUserInterface As Boolean
     Private m_format_destination As FORMAT_CONSTANT
     Private m_isMultiScan As Boolean
     Private m_format_compression As COMPRESSION_CONSTANT
@@ -73,14 +73,14 @@ Public Class ltfScan
     End Property
 
     ''' <summary>
-    ''' Backed by m_is_debug. The setter only stores the flag and makes no TWAIN call.
+    ''' The setter only stores the flag and makes no TWAIN call.
     ''' </summary>
     Public Property isHideUserInterface() As Boolean
         Get
-            Return m_is_debug
+            Return m_isHideUserInterface
         End Get
         Set(ByVal Value As Boolean)
-            m_is_debug = Value
+            m_isHideUserInterface = Value
         End Set
     End Property
 
@@ -198,19 +198,19 @@ Public Class ltfScan
     End Function
 
     '  int  PASCAL TWAIN_SetCurrentResolution(double DPI);
-    Public Declare Function TWAIN_SetCurrentResolution Lib "Eztw32.dll" (ByVal neufdix As Double) As Integer
+    Public Declare Function TWAIN_SetCurrentResolution Lib "Eztw32.dll" (ByVal DPI As Double) As Integer
 
     ' int  PASCAL TWAIN_SetCurrentPixelType(UINT wPixelType);
-    Public Declare Function TWAIN_SetCurrentPixelType Lib "Eztw32.dll" (ByVal deux As Integer) As Integer
+    Public Declare Function TWAIN_SetCurrentPixelType Lib "Eztw32.dll" (ByVal wPixelType As Integer) As Integer
 
     ' int  PASCAL TWAIN_LoadSourceManager(void);
     Public Declare Function TWAIN_LoadSourceManager Lib "Eztw32.dll" () As Integer
 
     '  int  PASCAL TWAIN_SetCurrentUnits(UINT  wPdfUnits);
-    Public Declare Function TWAIN_SetCurrentUnits Lib "Eztw32.dll" (ByVal zero As Integer) As Integer
+    Public Declare Function TWAIN_SetCurrentUnits Lib "Eztw32.dll" (ByVal wUnits As Integer) As Integer
 
     '  int  PASCAL TWAIN_SetBitDepth(UINT bitsperpixel);
-    Public Declare Function TWAIN_SetBitDepth Lib "Eztw32.dll" (ByVal zero As Integer) As Integer
+    Public Declare Function TWAIN_SetBitDepth Lib "Eztw32.dll" (ByVal bitsPerPixel As Integer) As Integer
 
     '  int  PASCAL TWAIN_OpenSourceManager(HWND hwnd);
     Public Declare Function TWAIN_OpenSourceManager Lib "EZTW32.DLL" (ByVal hwnd As IntPtr) As Integer
@@ -245,19 +245,19 @@ Public Class ltfScan2
     End Function
 
     '    int PASCAL TWAIN_SetCurrentResolution(double DPI);
-    Public Declare Function TWAIN_SetCurrentResolution Lib "Eztw32.dll" (ByVal neufdix As Double) As Integer
+    Public Declare Function TWAIN_SetCurrentResolution Lib "Eztw32.dll" (ByVal DPI As Double) As Integer
 
     '    int PASCAL TWAIN_SetCurrentPixelType(UINT wPixelType);
-    Public Declare Function TWAIN_SetCurrentPixelType Lib "Eztw32.dll" (ByVal deux As Integer) As Integer
+    Public Declare Function TWAIN_SetCurrentPixelType Lib "Eztw32.dll" (ByVal wPixelType As Integer) As Integer
 
     '    int PASCAL TWAIN_LoadSourceManager(void);
     Public Declare Function TWAIN_LoadSourceManager Lib "Eztw32.dll" () As Integer
 
     '    int PASCAL TWAIN_SetCurrentUnits(UINT  wPdfUnits);
-    Public Declare Function TWAIN_SetCurrentUnits Lib "Eztw32.dll" (ByVal zero As Integer) As Integer
+    Public Declare Function TWAIN_SetCurrentUnits Lib "Eztw32.dll" (ByVal wUnits As Integer) As Integer
 
     '    int PASCAL TWAIN_SetBitDepth(UINT bitsperpixel);
-    Public Declare Function TWAIN_SetBitDepth Lib "Eztw32.dll" (ByVal zero As Integer) As Integer
+    Public Declare Function TWAIN_SetBitDepth Lib "Eztw32.dll" (ByVal bitsPerPixel As Integer) As Integer
 
     '    int PASCAL TWAIN_OpenSourceManager(HWND hwnd);
     Public Declare Function TWAIN_OpenSourceManager Lib "EZTW32.DLL" (ByVal hwnd As IntPtr) As Integer

@@ -41,17 +41,17 @@ Public Class ltfScanControl
 #End Region
 
     Private Shared connected_objects As New List(Of WeakReference)
-    Private PaperSize_Selection As Integer
+    Private m_selectedPage As Integer
 
     ''' <summary>
     ''' Stored as given, with no range check; it starts at 0.
     ''' </summary>
     Public Property selectedPage() As Integer
         Get
-            Return PaperSize_Selection
+            Return m_selectedPage
         End Get
         Set(ByVal Value As Integer)
-            PaperSize_Selection = Value
+            m_selectedPage = Value
         End Set
     End Property
 
