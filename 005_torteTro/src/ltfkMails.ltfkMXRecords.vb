@@ -15,8 +15,6 @@ Public Class albevanMxRecords
 
     Public ReadOnly Property fileName() As String
         Get
-            fileName = ""
-
             ' For domain example.com this gives example.com%.albevan_LibMails.
             fileName = domain & "%.albevan_LibMails"
         End Get
